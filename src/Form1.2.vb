@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' limited to 1 through 6. Each of these labels must hold numeric text, because CDbl throws on
     ''' anything else.
     ''' </summary>
-    Private Sub vyberc_1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyberc_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyberc_1.SelectedIndexChanged
 
         ' With no selection (SelectedIndex -1) no branch matches, so the weight and the class keep
         ' their previous values.
@@ -100,7 +100,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Sets Label71 to 1, 0 or -1 and recomputes Label69 in the same way as the speed handler.
     ''' </summary>
-    Private Sub vyberc_2_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyberc_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyberc_2.SelectedIndexChanged
 
         If vyberc_2.SelectedIndex = 0 Then
             Label71.Text = "1"

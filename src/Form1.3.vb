@@ -94,8 +94,6 @@ Partial Public Class Form1
 
         If vyberp_5.SelectedIndex = 0 Then
             Label48.Text = "1"
-            ' Label41 is rewritten only for indices 0 and 1; choosing index 2 leaves whichever
-            ' text was shown before.
             Label41.Text = "Obchodní výlohy, reklamy, sportoviště, nádraží, skladiště"
             Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
             If CDbl(Label77.Text) < 1 Then
@@ -118,6 +116,7 @@ Partial Public Class Form1
             ' This is the only negative weight in the lists, so it is the one choice that can
             ' raise the class above 6 - (other weights).
             Label48.Text = "-1"
+            Label41.Text = " "
             Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
@@ -259,7 +258,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' IsAvailable reports only that some network connection is up, not that the server can be
         ' reached.
         If My.Computer.Network.IsAvailable Then

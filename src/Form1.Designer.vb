@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -336,6 +337,7 @@ Partial Class Form1
         'vyberp_6
         '
         Me.vyberp_6.FormattingEnabled = True
+        Me.vyberp_6.Items.AddRange(New Object() {"Nutné", "Není nutné"})
         Me.vyberp_6.Location = New System.Drawing.Point(11, 314)
         Me.vyberp_6.Name = "vyberp_6"
         Me.vyberp_6.Size = New System.Drawing.Size(261, 21)
@@ -354,6 +356,7 @@ Partial Class Form1
         'vyberp_5
         '
         Me.vyberp_5.FormattingEnabled = True
+        Me.vyberp_5.Items.AddRange(New Object() {"Vysoká", "Střední", "Nízká"})
         Me.vyberp_5.Location = New System.Drawing.Point(11, 251)
         Me.vyberp_5.Name = "vyberp_5"
         Me.vyberp_5.Size = New System.Drawing.Size(261, 21)
@@ -372,6 +375,7 @@ Partial Class Form1
         'vyberp_4
         '
         Me.vyberp_4.FormattingEnabled = True
+        Me.vyberp_4.Items.AddRange(New Object() {"Přítomna", "Nepřítomna"})
         Me.vyberp_4.Location = New System.Drawing.Point(10, 195)
         Me.vyberp_4.Name = "vyberp_4"
         Me.vyberp_4.Size = New System.Drawing.Size(261, 21)
@@ -390,6 +394,7 @@ Partial Class Form1
         'vyberp_3
         '
         Me.vyberp_3.FormattingEnabled = True
+        Me.vyberp_3.Items.AddRange(New Object() {"Chodci, cyklisté a motorová doprava", "Chodci a motorová doprava", "Chodci a cyklisté", "Pouze chodci", "Pouze cyklisté"})
         Me.vyberp_3.Location = New System.Drawing.Point(10, 137)
         Me.vyberp_3.Name = "vyberp_3"
         Me.vyberp_3.Size = New System.Drawing.Size(261, 21)
@@ -455,6 +460,7 @@ Partial Class Form1
         'vyberp_1
         '
         Me.vyberp_1.FormattingEnabled = True
+        Me.vyberp_1.Items.AddRange(New Object() {"Nízká", "Velmi nízká"})
         Me.vyberp_1.Location = New System.Drawing.Point(11, 19)
         Me.vyberp_1.Name = "vyberp_1"
         Me.vyberp_1.Size = New System.Drawing.Size(260, 21)
@@ -464,6 +470,7 @@ Partial Class Form1
         'vyberp_2
         '
         Me.vyberp_2.FormattingEnabled = True
+        Me.vyberp_2.Items.AddRange(New Object() {"Vysoká", "Střední", "Nízká"})
         Me.vyberp_2.Location = New System.Drawing.Point(10, 75)
         Me.vyberp_2.Name = "vyberp_2"
         Me.vyberp_2.Size = New System.Drawing.Size(261, 21)
@@ -629,6 +636,7 @@ Partial Class Form1
         'vyberc_7
         '
         Me.vyberc_7.FormattingEnabled = True
+        Me.vyberc_7.Items.AddRange(New Object() {"Velmi obtížná", "Obtížná", "Snadná"})
         Me.vyberc_7.Location = New System.Drawing.Point(11, 378)
         Me.vyberc_7.Name = "vyberc_7"
         Me.vyberc_7.Size = New System.Drawing.Size(261, 21)
@@ -647,6 +655,7 @@ Partial Class Form1
         'vyberc_6
         '
         Me.vyberc_6.FormattingEnabled = True
+        Me.vyberc_6.Items.AddRange(New Object() {"Vysoká", "Střední", "Nízká"})
         Me.vyberc_6.Location = New System.Drawing.Point(11, 314)
         Me.vyberc_6.Name = "vyberc_6"
         Me.vyberc_6.Size = New System.Drawing.Size(261, 21)
@@ -665,6 +674,7 @@ Partial Class Form1
         'vyberc_5
         '
         Me.vyberc_5.FormattingEnabled = True
+        Me.vyberc_5.Items.AddRange(New Object() {"Přítomna", "Nepřítomna"})
         Me.vyberc_5.Location = New System.Drawing.Point(11, 251)
         Me.vyberc_5.Name = "vyberc_5"
         Me.vyberc_5.Size = New System.Drawing.Size(261, 21)
@@ -683,6 +693,7 @@ Partial Class Form1
         'vyberc_4
         '
         Me.vyberc_4.FormattingEnabled = True
+        Me.vyberc_4.Items.AddRange(New Object() {"Ne", "Ano"})
         Me.vyberc_4.Location = New System.Drawing.Point(10, 195)
         Me.vyberc_4.Name = "vyberc_4"
         Me.vyberc_4.Size = New System.Drawing.Size(261, 21)
@@ -701,6 +712,7 @@ Partial Class Form1
         'vyberc_3
         '
         Me.vyberc_3.FormattingEnabled = True
+        Me.vyberc_3.Items.AddRange(New Object() {"Smíšená s vysokým podílem nemotorové dopravy", "Smíšená", "Pouze motorová"})
         Me.vyberc_3.Location = New System.Drawing.Point(10, 137)
         Me.vyberc_3.Name = "vyberc_3"
         Me.vyberc_3.Size = New System.Drawing.Size(261, 21)
@@ -766,6 +778,7 @@ Partial Class Form1
         'vyberc_1
         '
         Me.vyberc_1.FormattingEnabled = True
+        Me.vyberc_1.Items.AddRange(New Object() {"Velmi vysoká", "Vysoká", "Střední", "Nízká"})
         Me.vyberc_1.Location = New System.Drawing.Point(11, 19)
         Me.vyberc_1.Name = "vyberc_1"
         Me.vyberc_1.Size = New System.Drawing.Size(260, 21)
@@ -775,6 +788,7 @@ Partial Class Form1
         'vyberc_2
         '
         Me.vyberc_2.FormattingEnabled = True
+        Me.vyberc_2.Items.AddRange(New Object() {"Vysoká", "Střední", "Nízká"})
         Me.vyberc_2.Location = New System.Drawing.Point(10, 75)
         Me.vyberc_2.Name = "vyberc_2"
         Me.vyberc_2.Size = New System.Drawing.Size(261, 21)
@@ -1084,6 +1098,7 @@ Partial Class Form1
         'vyber_8
         '
         Me.vyber_8.FormattingEnabled = True
+        Me.vyber_8.Items.AddRange(New Object() {"Velmi obtížná", "Obtížná", "Snadná"})
         Me.vyber_8.Location = New System.Drawing.Point(10, 453)
         Me.vyber_8.Name = "vyber_8"
         Me.vyber_8.Size = New System.Drawing.Size(261, 21)
@@ -1102,6 +1117,7 @@ Partial Class Form1
         'vyber_7
         '
         Me.vyber_7.FormattingEnabled = True
+        Me.vyber_7.Items.AddRange(New Object() {"Vysoká", "Střední", "Nízká"})
         Me.vyber_7.Location = New System.Drawing.Point(10, 389)
         Me.vyber_7.Name = "vyber_7"
         Me.vyber_7.Size = New System.Drawing.Size(261, 21)
@@ -1120,6 +1136,7 @@ Partial Class Form1
         'vyber_6
         '
         Me.vyber_6.FormattingEnabled = True
+        Me.vyber_6.Items.AddRange(New Object() {"Přítomna", "Nepřítomna"})
         Me.vyber_6.Location = New System.Drawing.Point(10, 326)
         Me.vyber_6.Name = "vyber_6"
         Me.vyber_6.Size = New System.Drawing.Size(261, 21)
@@ -1138,6 +1155,7 @@ Partial Class Form1
         'vyber_5
         '
         Me.vyber_5.FormattingEnabled = True
+        Me.vyber_5.Items.AddRange(New Object() {"Vysoká", "Střední"})
         Me.vyber_5.Location = New System.Drawing.Point(10, 259)
         Me.vyber_5.Name = "vyber_5"
         Me.vyber_5.Size = New System.Drawing.Size(261, 21)
@@ -1156,6 +1174,7 @@ Partial Class Form1
         'vyber_4
         '
         Me.vyber_4.FormattingEnabled = True
+        Me.vyber_4.Items.AddRange(New Object() {"Ne", "Ano"})
         Me.vyber_4.Location = New System.Drawing.Point(10, 195)
         Me.vyber_4.Name = "vyber_4"
         Me.vyber_4.Size = New System.Drawing.Size(261, 21)
@@ -1174,6 +1193,7 @@ Partial Class Form1
         'vyber_3
         '
         Me.vyber_3.FormattingEnabled = True
+        Me.vyber_3.Items.AddRange(New Object() {"Smíšená s vysokým podílem nemotorové dopravy", "Smíšená", "Pouze motorová"})
         Me.vyber_3.Location = New System.Drawing.Point(10, 137)
         Me.vyber_3.Name = "vyber_3"
         Me.vyber_3.Size = New System.Drawing.Size(261, 21)
@@ -1239,6 +1259,7 @@ Partial Class Form1
         'vyber_1
         '
         Me.vyber_1.FormattingEnabled = True
+        Me.vyber_1.Items.AddRange(New Object() {"Velmi vysoká", "Vysoká", "Střední", "Nízká"})
         Me.vyber_1.Location = New System.Drawing.Point(11, 19)
         Me.vyber_1.Name = "vyber_1"
         Me.vyber_1.Size = New System.Drawing.Size(260, 21)
@@ -1248,6 +1269,7 @@ Partial Class Form1
         'vyber_2
         '
         Me.vyber_2.FormattingEnabled = True
+        Me.vyber_2.Items.AddRange(New Object() {"Vysoká", "Střední", "Nízká"})
         Me.vyber_2.Location = New System.Drawing.Point(10, 75)
         Me.vyber_2.Name = "vyber_2"
         Me.vyber_2.Size = New System.Drawing.Size(261, 21)

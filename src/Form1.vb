@@ -36,7 +36,7 @@ Partial Public Class Form1
     ''' SelectedIndex of -1 or one without a branch changes nothing, so the previous weight stays in
     ''' effect.
     ''' </summary>
-    Private Sub cb_test_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cb_test_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_1.SelectedIndexChanged
         If vyber_1.SelectedIndex = 0 Then
             Label1.Text = "2"
             ' The sum is turned into text, and late binding converts it back to Double for the
@@ -90,7 +90,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub cb_test2_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cb_test2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_2.SelectedIndexChanged
         ' The traffic weights run from 1 down to -1. A lower weight raises the computed class by
         ' the same amount.
         If vyber_2.SelectedIndex = 0 Then
@@ -130,7 +130,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub vyber_3_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyber_3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_3.SelectedIndexChanged
         ' Here the weights are 2, 1 and 0, so this choice alone can shift the result by two
         ' classes.
         If vyber_3.SelectedIndex = 0 Then
@@ -162,7 +162,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub vyber_4_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyber_4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_4.SelectedIndexChanged
         ' This handler and the vyber_5 and vyber_6 handlers only toggle their weight between 1 and
         ' 0.
         If vyber_4.SelectedIndex = 0 Then
@@ -185,7 +185,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub vyber_5_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyber_5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_5.SelectedIndexChanged
         If vyber_5.SelectedIndex = 0 Then
             Label15.Text = "1"
             ' Label34 and Label33 are display text for the chosen option and do not affect Label3.
@@ -212,7 +212,7 @@ Partial Public Class Form1
 
         End If
     End Sub
-    Private Sub vyber_6_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyber_6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_6.SelectedIndexChanged
         If vyber_6.SelectedIndex = 0 Then
             Label16.Text = "1"
             Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
@@ -233,7 +233,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub vyber_7_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyber_7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_7.SelectedIndexChanged
         ' This is the only handler apart from vyber_1 and vyber_2 that can write a negative
         ' weight, through index 2.
         If vyber_7.SelectedIndex = 0 Then
@@ -271,7 +271,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub vyber_8_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub vyber_8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_8.SelectedIndexChanged
         ' The weights are 2, 1 and 0, matching the largest positive weight in vyber_1 and vyber_3.
         If vyber_8.SelectedIndex = 0 Then
             Label18.Text = "2"
@@ -302,7 +302,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' On .NET Framework, Process.Start with a URL string goes through the shell, so the
         ' address opens in the default browser.
         Process.Start("http://www.lamp-vendor.example")

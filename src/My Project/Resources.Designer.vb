@@ -1,0 +1,22 @@
+Namespace My.Resources
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("WindowsApp2.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property logo_2015_600px() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("logo_2015_600px"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
