@@ -268,13 +268,18 @@ Partial Public Class Form1
             Dim sTemp As String
             objReq = CType(System.Net.WebRequest.Create("http://www.vendor-site.example/x.txt"), System.Net.HttpWebRequest)
             ' GetResponse throws WebException when the host cannot be reached or the server
-            ' answers with an error status.
-            objResp = CType(objReq.GetResponse(), System.Net.HttpWebResponse)
-            ' The reader and response are not disposed here, so the connection stays held until
-            ' they are collected.
+            ' answers with an error status; that is reported like a missing connection.
+            Try
+                objResp = CType(objReq.GetResponse(), System.Net.HttpWebResponse)
+            Catch ex As Net.WebException
+                MsgBox("Žádné připojeni k internetu!")
+                Exit Sub
+            End Try
+            ' The response is closed once read, so that its connection is free for the next check.
             objReader = New IO.StreamReader(objResp.GetResponseStream())
 
             sTemp = objReader.ReadToEnd
+            objResp.Close()
             Dim pc As String
             pc = Application.ProductVersion
             If sTemp.Contains(pc) = True Then

@@ -201,7 +201,7 @@ Partial Public Class Form1
         ElseIf vyber_5.SelectedIndex = 1 Then
             Label15.Text = "0"
             Label34.Text = "≤ 3"
-            Label33.Text = "≤ 3"
+            Label33.Text = "≥ 3"
             Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
             If Label3.Text < 1 Then
                 Label3.Text = "1"

@@ -5,6 +5,8 @@ Public Class CalculatorTests
         Using form As New WindowsApp2.Form1()
             form.vyber_1.SelectedItem = "Velmi vysoká"
             form.vyber_2.SelectedItem = "Vysoká"
+            form.vyber_5.SelectedItem = "Střední"
+            Assert.Equal({"≤ 3", "≥ 3"}, {form.Label34.Text, form.Label33.Text})
             Assert.Equal({"2", "1", "3"}, {form.Label1.Text, form.Label2.Text, form.Label3.Text})
             Assert.Equal("v ≥ 100 km/h", form.Label6.Text)
             Assert.Equal("> 65% max. kapacity", form.Label27.Text)

@@ -4,9 +4,10 @@ Imports System.Threading
 
 Public Class VendorTests
 
-    ' Answers one request that arrives through the proxy setting with the given body, clicks
-    ' "Ověřit aktualizace" and returns the message box's text and the address that was asked for.
-    Private Shared Function CheckForUpdate(body As String) As String()
+    ' Answers each request that arrives through the proxy setting with the given body (with no
+    ' body nothing listens), clicks "Ověřit aktualizace" the given number of times and returns the
+    ' last message box's text and the address that was asked for.
+    Private Shared Function CheckForUpdate(body As String, Optional clicks As Integer = 1) As String()
         Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
@@ -14,15 +15,18 @@ Public Class VendorTests
         Dim requested As String = Nothing
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://*:" & port & "/")
-        listener.Start()
+        If body IsNot Nothing Then listener.Start()
         Dim server As New Thread(
             Sub()
                 Try
-                    Dim context = listener.GetContext()
-                    requested = context.Request.Url.Host & context.Request.Url.AbsolutePath
-                    Dim bytes = Text.Encoding.UTF8.GetBytes(body)
-                    context.Response.OutputStream.Write(bytes, 0, bytes.Length)
-                    context.Response.Close()
+                    While True
+                        Dim context = listener.GetContext()
+                        requested = context.Request.Url.Host & context.Request.Url.AbsolutePath
+                        Dim bytes = Text.Encoding.UTF8.GetBytes(body)
+                        context.Response.ContentLength64 = bytes.Length
+                        context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                        context.Response.Close()
+                    End While
                 Catch ex As Exception
                 End Try
             End Sub)
@@ -33,7 +37,11 @@ Public Class VendorTests
             Using form As New WindowsApp2.Form1()
                 form.Show()
                 form.TabControl1.SelectedTab = form.TabPage3
-                Return {ClickAndReadMessage(form.Button1), requested}
+                Dim message As String = Nothing
+                For click = 1 To clicks
+                    message = ClickAndReadMessage(form.Button1)
+                Next
+                Return {message, requested}
             End Using
         Finally
             WebRequest.DefaultWebProxy = savedProxy
@@ -45,22 +53,22 @@ Public Class VendorTests
     ' MsgBox opens a modal box; a timer started before the click reads its text and closes it.
     Private Shared Function ClickAndReadMessage(button As Button) As String
         Dim message As String = Nothing
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                For Each open As Form In Application.OpenForms
-                    Dim field = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                    If field IsNot Nothing Then
-                        message = CStr(field.GetValue(open))
-                        timer.Stop()
-                        open.Close()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        button.PerformClick()
-        timer.Dispose()
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each open As Form In Application.OpenForms
+                        Dim field = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        If field IsNot Nothing Then
+                            message = CStr(field.GetValue(open))
+                            timer.Stop()
+                            open.Close()
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            button.PerformClick()
+        End Using
         Return message
     End Function
 
@@ -77,6 +85,16 @@ Public Class VendorTests
     <Fact>
     Public Sub UpdateCheckSaysNewVersionWhenVendorNamesAnother()
         Assert.Equal("Nová verze aplikace je k dispozici na www.vendor-site.example", CheckForUpdate("Current version: 2019.8")(0))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckStillAnswersOnTheThirdClick()
+        Assert.Equal("Používáte aktuální verzi aplikace", CheckForUpdate("Current version: 2019.9", 3)(0))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckReportsNoConnectionWhenVendorCannotBeReached()
+        Assert.Equal("Žádné připojeni k internetu!", CheckForUpdate(Nothing)(0))
     End Sub
 
     <Fact>
