@@ -36,7 +36,7 @@ Partial Public Class Form1
     ''' SelectedIndex of -1 or one without a branch changes nothing, so the previous weight stays in
     ''' effect.
     ''' </summary>
-    Private Sub cb_test_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_1.SelectedIndexChanged
+    Private Sub vyber_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_1.SelectedIndexChanged
         If vyber_1.SelectedIndex = 0 Then
             Label1.Text = "2"
             ' The sum is turned into text, and late binding converts it back to Double for the
@@ -90,7 +90,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub cb_test2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_2.SelectedIndexChanged
+    Private Sub vyber_2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_2.SelectedIndexChanged
         ' The traffic weights run from 1 down to -1. A lower weight raises the computed class by
         ' the same amount.
         If vyber_2.SelectedIndex = 0 Then
