@@ -292,7 +292,3 @@ Partial Public Class Form1
         End If
     End Sub
 End Class
-
-Class KeyValuePair
-
-End Class
