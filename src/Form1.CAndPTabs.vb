@@ -25,7 +25,7 @@ Partial Public Class Form1
             Label72.Text = "3"
             '    <!-- třída komunikace -->
 
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
             ' Label69.Text is a string compared with a number, so VB converts it to Double for the
             ' test. For example, weights 3, 1, 2, 1, 1, 1, 2 sum to 11, and 6 - 11 = -5 is shown
@@ -49,7 +49,7 @@ Partial Public Class Form1
 
             Label72.Text = "2"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
             If Label69.Text < 1 Then
                 Label69.Text = "1"
@@ -65,7 +65,7 @@ Partial Public Class Form1
         ElseIf vyberc_1.SelectedIndex = 2 Then
             Label72.Text = "0"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
             If Label69.Text < 1 Then
                 Label69.Text = "1"
@@ -81,7 +81,7 @@ Partial Public Class Form1
         ElseIf vyberc_1.SelectedIndex = 3 Then
             Label72.Text = "-1"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
             If Label69.Text < 1 Then
                 Label69.Text = "1"
@@ -105,7 +105,7 @@ Partial Public Class Form1
         If vyberc_2.SelectedIndex = 0 Then
             Label71.Text = "1"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -122,7 +122,7 @@ Partial Public Class Form1
             Label71.Text = "0"
             ' Every branch of every handler repeats this formula. A change to the weighting has to
             ' be made in each copy, or the result will depend on which combo box changed last.
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -136,7 +136,7 @@ Partial Public Class Form1
 
         ElseIf vyberc_2.SelectedIndex = 2 Then
             Label71.Text = "-1"
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -161,7 +161,7 @@ Partial Public Class Form1
         If vyberc_3.SelectedIndex = 0 Then
             Label61.Text = "2"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -176,7 +176,7 @@ Partial Public Class Form1
         ElseIf vyberc_3.SelectedIndex = 1 Then
             Label61.Text = "1"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -191,7 +191,7 @@ Partial Public Class Form1
 
         ElseIf vyberc_3.SelectedIndex = 2 Then
             Label61.Text = "0"
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -215,7 +215,7 @@ Partial Public Class Form1
         If vyberc_4.SelectedIndex = 0 Then
             Label60.Text = "1"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -230,7 +230,7 @@ Partial Public Class Form1
         ElseIf vyberc_4.SelectedIndex = 1 Then
             Label60.Text = "0"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -253,7 +253,7 @@ Partial Public Class Form1
         If vyberc_5.SelectedIndex = 0 Then
             Label58.Text = "1"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -268,7 +268,7 @@ Partial Public Class Form1
 
         ElseIf vyberc_5.SelectedIndex = 1 Then
             Label58.Text = "0"
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -294,7 +294,7 @@ Partial Public Class Form1
             Label57.Text = "1"
             Label39.Text = "Obchodní výlohy, reklamy, sportoviště, nádraží, skladiště"
 
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -310,7 +310,7 @@ Partial Public Class Form1
         ElseIf vyberc_6.SelectedIndex = 1 Then
             Label57.Text = "0"
             Label39.Text = "Běžná situace"
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -327,7 +327,7 @@ Partial Public Class Form1
             Label57.Text = "-1"
             Label39.Text = " "
 
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -351,7 +351,7 @@ Partial Public Class Form1
         If vyberc_7.SelectedIndex = 0 Then
             Label56.Text = "2"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -366,7 +366,7 @@ Partial Public Class Form1
         ElseIf vyberc_7.SelectedIndex = 1 Then
             Label56.Text = "1"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -382,7 +382,7 @@ Partial Public Class Form1
         ElseIf vyberc_7.SelectedIndex = 2 Then
             Label56.Text = "0"
             '    <!-- třída komunikace -->
-            Label69.Text = (6 - CDbl((CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text)).ToString()))
+            Label69.Text = 6 - (CDbl(Label72.Text) + CDbl(Label71.Text) + CDbl(Label61.Text) + CDbl(Label60.Text) + CDbl(Label58.Text) + CDbl(Label57.Text) + CDbl(Label56.Text))
 
 
             If Label69.Text < 1 Then
@@ -410,7 +410,7 @@ Partial Public Class Form1
             ' from the label.
             Label80.Text = "1" '---jízda
             '    <!-- třída komunikace -->
-            Label77.Text = (6 - CDbl((CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString()))
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
 
 
             ' For example, weights 1 and 1 with the rest at 0 give 6 - 2 = 4.
@@ -432,7 +432,7 @@ Partial Public Class Form1
 
             Label80.Text = "0"
             '    <!-- třída komunikace -->
-            Label77.Text = (6 - CDbl((CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString()))
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
 
 
             If Label77.Text < 1 Then
@@ -457,7 +457,7 @@ Partial Public Class Form1
         If vyberp_2.SelectedIndex = 0 Then
             Label79.Text = "1"
             '    <!-- třída komunikace -->
-            Label77.Text = (6 - CDbl((CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString()))
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
 
 
             If Label77.Text < 1 Then
@@ -473,7 +473,7 @@ Partial Public Class Form1
         ElseIf vyberp_2.SelectedIndex = 1 Then
             Label79.Text = "0"
             '    <!-- třída komunikace -->
-            Label77.Text = (6 - CDbl((CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString()))
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
 
 
             If Label77.Text < 1 Then
@@ -489,7 +489,7 @@ Partial Public Class Form1
         ElseIf vyberp_2.SelectedIndex = 2 Then
             Label79.Text = "-1"
             '    <!-- třída komunikace -->
-            Label77.Text = (6 - CDbl((CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString()))
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
 
 
             If Label77.Text < 1 Then

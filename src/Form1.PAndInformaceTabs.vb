@@ -12,12 +12,10 @@ Partial Public Class Form1
         ' leaves both the weight and Label77 unchanged.
         If vyberp_3.SelectedIndex = 0 Then
             Label50.Text = "2"
-            ' The sum is turned into a string by ToString before the subtraction, and late binding
-            ' turns it back into a number for "6 -". Every weight label, including Label80 and
-            ' Label79, which these handlers never write, must hold text that CDbl can parse, or
-            ' this throws InvalidCastException. Example: Label50 = 2 and all others 0 gives 6 - 2
-            ' = 4.
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            ' Every weight label, including Label80 and Label79, which these handlers never write,
+            ' must hold text that CDbl can parse, or this throws InvalidCastException. Example:
+            ' Label50 = 2 and all others 0 gives 6 - 2 = 4.
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             ' The result is clamped into 1..6. Example: weights summing to -1 give 7, shown as 6;
             ' a sum of 7 gives -1, shown as 1.
             If CDbl(Label77.Text) < 1 Then
@@ -28,7 +26,7 @@ Partial Public Class Form1
             End If
         ElseIf vyberp_3.SelectedIndex = 1 Then
             Label50.Text = "1"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -38,7 +36,7 @@ Partial Public Class Form1
         ElseIf vyberp_3.SelectedIndex = 2 Then
             ' Indices 1 and 2 carry the same weight, as do indices 3 and 4.
             Label50.Text = "1"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -47,7 +45,7 @@ Partial Public Class Form1
             End If
         ElseIf vyberp_3.SelectedIndex = 3 Then
             Label50.Text = "0"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -56,7 +54,7 @@ Partial Public Class Form1
             End If
         ElseIf vyberp_3.SelectedIndex = 4 Then
             Label50.Text = "0"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -71,7 +69,7 @@ Partial Public Class Form1
     Private Sub vyberp_4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyberp_4.SelectedIndexChanged
         If vyberp_4.SelectedIndex = 0 Then
             Label49.Text = "1"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -80,7 +78,7 @@ Partial Public Class Form1
             End If
         ElseIf vyberp_4.SelectedIndex = 1 Then
             Label49.Text = "0"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -95,7 +93,7 @@ Partial Public Class Form1
         If vyberp_5.SelectedIndex = 0 Then
             Label48.Text = "1"
             Label41.Text = "Obchodní výlohy, reklamy, sportoviště, nádraží, skladiště"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -105,7 +103,7 @@ Partial Public Class Form1
         ElseIf vyberp_5.SelectedIndex = 1 Then
             Label48.Text = "0"
             Label41.Text = "Běžná situace"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -117,7 +115,7 @@ Partial Public Class Form1
             ' raise the class above 6 - (other weights).
             Label48.Text = "-1"
             Label41.Text = " "
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -132,7 +130,7 @@ Partial Public Class Form1
 
         If vyberp_6.SelectedIndex = 0 Then
             Label47.Text = "1"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If
@@ -141,7 +139,7 @@ Partial Public Class Form1
             End If
         ElseIf vyberp_6.SelectedIndex = 1 Then
             Label47.Text = "0"
-            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text)).ToString
+            Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
             If CDbl(Label77.Text) < 1 Then
                 Label77.Text = "1"
             End If

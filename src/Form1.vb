@@ -39,11 +39,10 @@ Partial Public Class Form1
     Private Sub vyber_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_1.SelectedIndexChanged
         If vyber_1.SelectedIndex = 0 Then
             Label1.Text = "2"
-            ' The sum is turned into text, and late binding converts it back to Double for the
-            ' subtraction. The result is stored as text. Every weight label must hold text that
-            ' CDbl can parse in the current culture, or an InvalidCastException is thrown. For
-            ' example, weights 1, 0, 0, 0, 0, 0, 0, 0 give 6 - 1 = 5.
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            ' The result is stored as text. Every weight label must hold text that CDbl can parse
+            ' in the current culture, or an InvalidCastException is thrown. For example, weights
+            ' 1, 0, 0, 0, 0, 0, 0, 0 give 6 - 1 = 5.
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             ' Comparing this text with a number converts the text to Double, so the clamp is
             ' numeric rather than alphabetical. The largest possible sum is 2+1+2+1+1+1+1+2 = 11,
             ' which gives -5 and is raised to 1. The smallest is -2-1-1 = -4, which gives 10 and
@@ -59,7 +58,7 @@ Partial Public Class Form1
 
         ElseIf vyber_1.SelectedIndex = 1 Then
             Label1.Text = "1"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -69,7 +68,7 @@ Partial Public Class Form1
             Label6.Text = "70 < v < 100 km/h"
         ElseIf vyber_1.SelectedIndex = 2 Then
             Label1.Text = "-1"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -79,7 +78,7 @@ Partial Public Class Form1
             Label6.Text = "40 < v ≤ 70 km/h"
         ElseIf vyber_1.SelectedIndex = 3 Then
             Label1.Text = "-2"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -99,7 +98,7 @@ Partial Public Class Form1
             ' by any calculation.
             Label27.Text = "> 65% max. kapacity"
             Label28.Text = "> 45% max. kapacity"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -110,7 +109,7 @@ Partial Public Class Form1
             Label2.Text = "0"
             Label27.Text = "35–65% max. kapacity"
             Label28.Text = "15–45% max. kapacity"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -121,7 +120,7 @@ Partial Public Class Form1
             Label2.Text = "-1"
             Label27.Text = "< 35% max. kapacity"
             Label28.Text = "< 15% max. kapacity"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -135,7 +134,7 @@ Partial Public Class Form1
         ' classes.
         If vyber_3.SelectedIndex = 0 Then
             Label9.Text = "2"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -144,7 +143,7 @@ Partial Public Class Form1
             End If
         ElseIf vyber_3.SelectedIndex = 1 Then
             Label9.Text = "1"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -153,7 +152,7 @@ Partial Public Class Form1
             End If
         ElseIf vyber_3.SelectedIndex = 2 Then
             Label9.Text = "0"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -167,7 +166,7 @@ Partial Public Class Form1
         ' 0.
         If vyber_4.SelectedIndex = 0 Then
             Label14.Text = "1"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -176,7 +175,7 @@ Partial Public Class Form1
             End If
         ElseIf vyber_4.SelectedIndex = 1 Then
             Label14.Text = "0"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -191,7 +190,7 @@ Partial Public Class Form1
             ' Label34 and Label33 are display text for the chosen option and do not affect Label3.
             Label34.Text = "> 3"
             Label33.Text = "< 3"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -202,7 +201,7 @@ Partial Public Class Form1
             Label15.Text = "0"
             Label34.Text = "≤ 3"
             Label33.Text = "≥ 3"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -215,7 +214,7 @@ Partial Public Class Form1
     Private Sub vyber_6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles vyber_6.SelectedIndexChanged
         If vyber_6.SelectedIndex = 0 Then
             Label16.Text = "1"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -224,7 +223,7 @@ Partial Public Class Form1
             End If
         ElseIf vyber_6.SelectedIndex = 1 Then
             Label16.Text = "0"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -241,7 +240,7 @@ Partial Public Class Form1
             ' Label35 describes the surroundings for the chosen option and has no effect on the
             ' weight.
             Label35.Text = "Obchodní výlohy, reklamy, sportoviště, nádraží, skladiště"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -251,7 +250,7 @@ Partial Public Class Form1
         ElseIf vyber_7.SelectedIndex = 1 Then
             Label17.Text = "0"
             Label35.Text = "Běžná situace"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -262,7 +261,7 @@ Partial Public Class Form1
             Label17.Text = "-1"
             ' A single space replaces the explanation for this option.
             Label35.Text = " "
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -275,7 +274,7 @@ Partial Public Class Form1
         ' The weights are 2, 1 and 0, matching the largest positive weight in vyber_1 and vyber_3.
         If vyber_8.SelectedIndex = 0 Then
             Label18.Text = "2"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -284,7 +283,7 @@ Partial Public Class Form1
             End If
         ElseIf vyber_8.SelectedIndex = 1 Then
             Label18.Text = "1"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
@@ -293,7 +292,7 @@ Partial Public Class Form1
             End If
         ElseIf vyber_8.SelectedIndex = 2 Then
             Label18.Text = "0"
-            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text)).ToString
+            Label3.Text = 6 - (CDbl(Label1.Text) + CDbl(Label2.Text) + CDbl(Label9.Text) + CDbl(Label14.Text) + CDbl(Label15.Text) + CDbl(Label16.Text) + CDbl(Label17.Text) + CDbl(Label18.Text))
             If Label3.Text < 1 Then
                 Label3.Text = "1"
             End If
