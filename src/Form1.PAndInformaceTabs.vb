@@ -263,7 +263,7 @@ Partial Public Class Form1
             Dim objReq As Net.HttpWebRequest
             Dim objResp As Net.HttpWebResponse
             Dim objReader As IO.StreamReader
-            Dim sTemp As String
+            Dim sVersionFile As String
             objReq = CType(System.Net.WebRequest.Create("http://www.vendor-site.example/x.txt"), System.Net.HttpWebRequest)
             ' GetResponse throws WebException when the host cannot be reached or the server
             ' answers with an error status; that is reported like a missing connection.
@@ -276,11 +276,9 @@ Partial Public Class Form1
             ' The response is closed once read, so that its connection is free for the next check.
             objReader = New IO.StreamReader(objResp.GetResponseStream())
 
-            sTemp = objReader.ReadToEnd
+            sVersionFile = objReader.ReadToEnd
             objResp.Close()
-            Dim pc As String
-            pc = Application.ProductVersion
-            If sTemp.Contains(pc) = True Then
+            If sVersionFile.Contains(Application.ProductVersion) Then
                 MsgBox("Používáte aktuální verzi aplikace")
             Else
                 MsgBox("Nová verze aplikace je k dispozici na www.vendor-site.example")
