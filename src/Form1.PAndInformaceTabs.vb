@@ -111,8 +111,8 @@ Partial Public Class Form1
                 Label77.Text = "6"
             End If
         ElseIf vyberp_5.SelectedIndex = 2 Then
-            ' This is the only negative weight in the lists, so it is the one choice that can
-            ' raise the class above 6 - (other weights).
+            ' This and the last choice of vyberp_2 are the only negative weights in the lists, so
+            ' they are the choices that can raise the class above 6 - (other weights).
             Label48.Text = "-1"
             Label41.Text = " "
             Label77.Text = 6 - (CDbl(Label80.Text) + CDbl(Label79.Text) + CDbl(Label50.Text) + CDbl(Label49.Text) + CDbl(Label48.Text) + CDbl(Label47.Text))
