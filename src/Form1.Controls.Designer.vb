@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents TabPage3 As TabPage
     Friend WithEvents LinkLabel3 As LinkLabel

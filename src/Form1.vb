@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Label1, Label2, Label9 and Label14 through Label18 each hold one choice's weight as text.
